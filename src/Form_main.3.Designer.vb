@@ -1,0 +1,65 @@
+Partial Class Form_main
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents ComboBox_port As System.Windows.Forms.ComboBox
+    Friend WithEvents Button_open_port As System.Windows.Forms.Button
+    Friend WithEvents TabControl_main As System.Windows.Forms.TabControl
+    Friend WithEvents TabPage1 As System.Windows.Forms.TabPage
+    Friend WithEvents TabPage2 As System.Windows.Forms.TabPage
+    Friend WithEvents TabPage3 As System.Windows.Forms.TabPage
+    Friend WithEvents RichTextBox1 As System.Windows.Forms.RichTextBox
+    Friend WithEvents Button_exit As System.Windows.Forms.Button
+    Friend WithEvents Button_stop As System.Windows.Forms.Button
+    Friend WithEvents Button_start As System.Windows.Forms.Button
+    Friend WithEvents Label1 As System.Windows.Forms.Label
+    Friend WithEvents Label_version As System.Windows.Forms.Label
+    Friend WithEvents Label_path As System.Windows.Forms.Label
+    Friend WithEvents TreeView_Config As System.Windows.Forms.TreeView
+    Friend WithEvents Label_state As System.Windows.Forms.Label
+    Friend WithEvents Button_get_state As System.Windows.Forms.Button
+    Friend WithEvents TabControl_config As System.Windows.Forms.TabControl
+    Friend WithEvents TabPage_input As System.Windows.Forms.TabPage
+    Friend WithEvents TabPage_owner As System.Windows.Forms.TabPage
+    Friend WithEvents TabPage_output As System.Windows.Forms.TabPage
+    Friend WithEvents TabPage_IButton As System.Windows.Forms.TabPage
+    Friend WithEvents TabPage_radio As System.Windows.Forms.TabPage
+    Friend WithEvents TabPage_DS1820 As System.Windows.Forms.TabPage
+    Friend WithEvents TabPage_GPRS As System.Windows.Forms.TabPage
+    Friend WithEvents TabPage_start As System.Windows.Forms.TabPage
+    Friend WithEvents Label_GPRS As System.Windows.Forms.Label
+    Friend WithEvents Label3 As System.Windows.Forms.Label
+    Friend WithEvents Label_input As System.Windows.Forms.Label
+    Friend WithEvents Label_owner As System.Windows.Forms.Label
+    Friend WithEvents Label_output As System.Windows.Forms.Label
+    Friend WithEvents Label_IButton As System.Windows.Forms.Label
+    Friend WithEvents Label_radio As System.Windows.Forms.Label
+    Friend WithEvents Label_DS1820 As System.Windows.Forms.Label
+    Friend WithEvents Button_default As System.Windows.Forms.Button
+    Friend WithEvents Button_save_file As System.Windows.Forms.Button
+    Friend WithEvents Button_open_file As System.Windows.Forms.Button
+    Friend WithEvents Button_download As System.Windows.Forms.Button
+    Friend WithEvents Button_upload As System.Windows.Forms.Button
+    Friend WithEvents OpenFileDialog1 As System.Windows.Forms.OpenFileDialog
+    Friend WithEvents SaveFileDialog1 As System.Windows.Forms.SaveFileDialog
+    Friend WithEvents Label_current_data As System.Windows.Forms.Label
+    Friend WithEvents TabPage_common As System.Windows.Forms.TabPage
+    Friend WithEvents Label2 As System.Windows.Forms.Label
+    Friend WithEvents Label_owner_gr As System.Windows.Forms.Label
+    Friend WithEvents TextBox_phone As System.Windows.Forms.TextBox
+    Friend WithEvents Label4 As System.Windows.Forms.Label
+    Friend WithEvents CheckBox_owner_gr8 As System.Windows.Forms.CheckBox
+    Friend WithEvents CheckBox_owner_gr7 As System.Windows.Forms.CheckBox
+    Friend WithEvents CheckBox_owner_gr6 As System.Windows.Forms.CheckBox
+    Friend WithEvents CheckBox_owner_gr5 As System.Windows.Forms.CheckBox
+    Friend WithEvents CheckBox_owner_gr4 As System.Windows.Forms.CheckBox
+    Friend WithEvents CheckBox_owner_gr3 As System.Windows.Forms.CheckBox
+    Friend WithEvents CheckBox_owner_gr2 As System.Windows.Forms.CheckBox
+    Friend WithEvents CheckBox_owner_gr1 As System.Windows.Forms.CheckBox
+    Friend WithEvents ToolTip1 As System.Windows.Forms.ToolTip
+    Friend WithEvents CheckBox_owner_sms_disarm As System.Windows.Forms.CheckBox
+    Friend WithEvents CheckBox_owner_sms_arm As System.Windows.Forms.CheckBox
+    Friend WithEvents CheckBox_owner_ring As System.Windows.Forms.CheckBox
+    Friend WithEvents CheckBox_owner_sms As System.Windows.Forms.CheckBox
+    Friend WithEvents CheckBox_vxod_24h As System.Windows.Forms.CheckBox
+
+End Class

@@ -4,7 +4,6 @@ Imports System.Threading
 Partial Public Class Form_main
     Inherits System.Windows.Forms.Form
 
-    Private Const OWNER8_PHONE_W8 As Integer = &H40 '64 (длина поля ОХРАНЕЦ Телефон в символах)
     Private Const PIN_CODE_W1 As Integer = &H41 'W1 65 (длина поля PIN-код модема) 2^0=0x01
 
     Private Sub CheckBox_brelok_home_gr5_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CheckBox_brelok_home_gr5.CheckedChanged

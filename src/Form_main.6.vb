@@ -9,11 +9,6 @@ Partial Public Class Form_main
     Private Const TAMPER_ALARM_EVENT As Integer = 37
     Private Const Balance_len As Integer = 19
 
-    Private Const OWNER8_PHONE_W1 As Integer = 57
-    Private Const OWNER8_PHONE_W3 As Integer = 59
-    Private Const OWNER8_PHONE_W5 As Integer = 61
-    Private Const OWNER8_PHONE_W7 As Integer = 63
-    Private Const OWNER8_PHONE_W8 As Integer = 64
 
 
     ''' <summary>

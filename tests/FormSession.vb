@@ -1,0 +1,61 @@
+Imports System.Reflection
+
+''' <summary>
+''' Runs Form_main as the program does, on a UI thread of its own with a Russian culture, and
+''' answers what its steps open: a message box is noted and closed, a file dialog gets FileName.
+''' </summary>
+Friend Class FormSession
+    Public ReadOnly Messages As New List(Of String)
+    Public FileName As String
+
+    Public Shared Function Run(ByVal steps As Action(Of Form_main, FormSession), Optional ByVal fileName As String = Nothing) As FormSession
+        Dim session As New FormSession With {.FileName = fileName}
+        Dim failure As Exception = Nothing
+        Dim ui As New Thread(Sub()
+                                 Try
+                                     Thread.CurrentThread.CurrentCulture = New Globalization.CultureInfo("ru-RU")
+                                     Using form As New Form_main(), timer As New System.Windows.Forms.Timer With {.Interval = 50}
+                                         AddHandler timer.Tick, Sub() session.Answer(form)
+                                         timer.Start()
+                                         form.Show()
+                                         Application.DoEvents()
+                                         steps(form, session)
+                                     End Using
+                                 Catch ex As Exception
+                                     failure = ex
+                                 End Try
+                             End Sub)
+        ui.SetApartmentState(ApartmentState.STA)
+        ui.Start()
+        ui.Join()
+        If failure IsNot Nothing Then Throw New Exception(failure.ToString())
+        Return session
+    End Function
+
+    ''' <summary>Lets the form work until the condition holds, for at most the given seconds.</summary>
+    Public Shared Sub WaitFor(ByVal condition As Func(Of Boolean), Optional ByVal seconds As Integer = 10)
+        Dim limit = DateTime.Now.AddSeconds(seconds)
+        Do Until condition() OrElse DateTime.Now > limit
+            Application.DoEvents()
+            Thread.Sleep(20)
+        Loop
+    End Sub
+
+    Private Sub Answer(ByVal main As Form)
+        For Each dialog As Form In Application.OpenForms.Cast(Of Form).ToList()
+            If dialog Is main Then Continue For
+            Dim text = dialog.GetType().GetField("msgbox_text", BindingFlags.NonPublic Or BindingFlags.Instance)
+            If text IsNot Nothing Then
+                SyncLock Messages
+                    Messages.Add(CStr(text.GetValue(dialog)))
+                End SyncLock
+                dialog.Close()
+            Else
+                Dim owner = dialog.GetType().GetField("owner", BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(dialog)
+                Dim field = Function(name As String) owner.GetType().BaseType.GetField(name, BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(owner)
+                CType(field("fileNameComboBox"), ComboBox).Text = FileName
+                CType(field("openSaveButton"), Button).PerformClick()
+            End If
+        Next
+    End Sub
+End Class

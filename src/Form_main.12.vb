@@ -39,6 +39,18 @@ Partial Public Class Form_main
             MsgBox(ex.Message)
         End Try
     End Sub
+    Private Sub TextBox_radio_code_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TextBox_radio_code.TextChanged
+        Try
+            ' Upper-case hex digits, 8 at most, as refresh_config stores them.
+            If Filter_text(TextBox_radio_code, Function(i, c) InStr("0123456789ABCDEF", c) > 0, 8) AndAlso TextBox_radio_code.Text <> radio_cfg(sensor - 1).code Then
+                radio_cfg(sensor - 1).code = TextBox_radio_code.Text
+                ' The 8th character gives the sensor's type: the page is filled again to show it.
+                If Len(TextBox_radio_code.Text) = 8 Then TreeView_Config_AfterSelect(TreeView_Config, Nothing)
+            End If
+        Catch ex As Exception
+            MsgBox(ex.Message)
+        End Try
+    End Sub
     Private Sub CheckBox_radio_gr1_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CheckBox_radio_gr1.CheckedChanged
         ' Checkbox grN sets group(N - 1). The eight groups use indexes 0 to 7.
         radio_cfg(sensor - 1).group(0) = CheckBox_radio_gr1.Checked

@@ -291,6 +291,53 @@ Partial Public Class Form_main
         owner_cfg(sensor - 1).ring = CheckBox_owner_ring.Checked
     End Sub
 
+    Private Sub TextBox_phone_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TextBox_phone.TextChanged
+        Try
+            ' A number in international form: digits, with a "+" allowed in first place.
+            If Filter_text(TextBox_phone, Function(i, c) (c >= "0" And c <= "9") Or (i = 1 And c = "+"), max_len_phone) Then
+                owner_cfg(sensor - 1).phone = TextBox_phone.Text
+            End If
+        Catch ex As Exception
+            MsgBox(ex.Message)
+        End Try
+    End Sub
+
+    Private Sub CheckBox_owner_sms_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CheckBox_owner_sms.CheckedChanged
+        owner_cfg(sensor - 1).all_sms = CheckBox_owner_sms.Checked
+    End Sub
+
+    Private Sub CheckBox_owner_gr1_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CheckBox_owner_gr1.CheckedChanged
+        owner_cfg(sensor - 1).group(0) = CheckBox_owner_gr1.Checked
+    End Sub
+
+    Private Sub CheckBox_owner_gr2_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CheckBox_owner_gr2.CheckedChanged
+        owner_cfg(sensor - 1).group(1) = CheckBox_owner_gr2.Checked
+    End Sub
+
+    Private Sub CheckBox_owner_gr3_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CheckBox_owner_gr3.CheckedChanged
+        owner_cfg(sensor - 1).group(2) = CheckBox_owner_gr3.Checked
+    End Sub
+
+    Private Sub CheckBox_owner_gr4_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CheckBox_owner_gr4.CheckedChanged
+        owner_cfg(sensor - 1).group(3) = CheckBox_owner_gr4.Checked
+    End Sub
+
+    Private Sub CheckBox_owner_gr5_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CheckBox_owner_gr5.CheckedChanged
+        owner_cfg(sensor - 1).group(4) = CheckBox_owner_gr5.Checked
+    End Sub
+
+    Private Sub CheckBox_owner_gr6_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CheckBox_owner_gr6.CheckedChanged
+        owner_cfg(sensor - 1).group(5) = CheckBox_owner_gr6.Checked
+    End Sub
+
+    Private Sub CheckBox_owner_gr7_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CheckBox_owner_gr7.CheckedChanged
+        owner_cfg(sensor - 1).group(6) = CheckBox_owner_gr7.Checked
+    End Sub
+
+    Private Sub CheckBox_owner_gr8_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CheckBox_owner_gr8.CheckedChanged
+        owner_cfg(sensor - 1).group(7) = CheckBox_owner_gr8.Checked
+    End Sub
+
     Private Sub CheckBox_owner_sms_arm_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CheckBox_owner_sms_arm.CheckedChanged
         owner_cfg(sensor - 1).sms_arm = CheckBox_owner_sms_arm.Checked
     End Sub

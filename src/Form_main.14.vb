@@ -393,4 +393,100 @@ Partial Public Class Form_main
         vxod_cfg(sensor - 1).norma_event = CheckBox_vxod_norma_event.Checked
     End Sub
 
+    Private Sub TextBox_vxod_ok_TextChanged(sender As Object, e As EventArgs) Handles TextBox_vxod_ok.TextChanged
+        Try
+            If Filter_text(TextBox_vxod_ok, AddressOf Text_char, len_text) Then vxod_cfg(sensor - 1).vxod_ok = TextBox_vxod_ok.Text
+        Catch exp As Exception
+            MsgBox(exp.Message)
+        End Try
+    End Sub
+
+    Private Sub TextBox_vxod_no_TextChanged(sender As Object, e As EventArgs) Handles TextBox_vxod_no.TextChanged
+        Try
+            If Filter_text(TextBox_vxod_no, AddressOf Text_char, len_text) Then vxod_cfg(sensor - 1).vxod_no = TextBox_vxod_no.Text
+        Catch exp As Exception
+            MsgBox(exp.Message)
+        End Try
+    End Sub
+
+    Private Sub TextBox_vxod_low_TextChanged(sender As Object, e As EventArgs) Handles TextBox_vxod_low.TextChanged
+        Try
+            If Filter_text(TextBox_vxod_low, AddressOf Text_char, len_text) Then vxod_cfg(sensor - 1).vxod_low = TextBox_vxod_low.Text
+        Catch exp As Exception
+            MsgBox(exp.Message)
+        End Try
+    End Sub
+
+    Private Sub CheckBox_vxod_gr1_CheckedChanged(sender As Object, e As EventArgs) Handles CheckBox_vxod_gr1.CheckedChanged
+        vxod_cfg(sensor - 1).group(0) = CheckBox_vxod_gr1.Checked
+    End Sub
+
+    Private Sub CheckBox_vxod_gr2_CheckedChanged(sender As Object, e As EventArgs) Handles CheckBox_vxod_gr2.CheckedChanged
+        vxod_cfg(sensor - 1).group(1) = CheckBox_vxod_gr2.Checked
+    End Sub
+
+    Private Sub CheckBox_vxod_gr3_CheckedChanged(sender As Object, e As EventArgs) Handles CheckBox_vxod_gr3.CheckedChanged
+        vxod_cfg(sensor - 1).group(2) = CheckBox_vxod_gr3.Checked
+    End Sub
+
+    Private Sub CheckBox_vxod_gr4_CheckedChanged(sender As Object, e As EventArgs) Handles CheckBox_vxod_gr4.CheckedChanged
+        vxod_cfg(sensor - 1).group(3) = CheckBox_vxod_gr4.Checked
+    End Sub
+
+    Private Sub CheckBox_vxod_gr5_CheckedChanged(sender As Object, e As EventArgs) Handles CheckBox_vxod_gr5.CheckedChanged
+        vxod_cfg(sensor - 1).group(4) = CheckBox_vxod_gr5.Checked
+    End Sub
+
+    Private Sub CheckBox_vxod_gr6_CheckedChanged(sender As Object, e As EventArgs) Handles CheckBox_vxod_gr6.CheckedChanged
+        vxod_cfg(sensor - 1).group(5) = CheckBox_vxod_gr6.Checked
+    End Sub
+
+    Private Sub CheckBox_vxod_gr7_CheckedChanged(sender As Object, e As EventArgs) Handles CheckBox_vxod_gr7.CheckedChanged
+        vxod_cfg(sensor - 1).group(6) = CheckBox_vxod_gr7.Checked
+    End Sub
+
+    Private Sub CheckBox_vxod_gr8_CheckedChanged(sender As Object, e As EventArgs) Handles CheckBox_vxod_gr8.CheckedChanged
+        vxod_cfg(sensor - 1).group(7) = CheckBox_vxod_gr8.Checked
+    End Sub
+
+    Private Sub CheckBox_vxod_24h_CheckedChanged(sender As Object, e As EventArgs) Handles CheckBox_vxod_24h.CheckedChanged
+        vxod_cfg(sensor - 1)._24h = CheckBox_vxod_24h.Checked
+    End Sub
+
+    Private Sub CheckBox_vxod_silent_CheckedChanged(sender As Object, e As EventArgs) Handles CheckBox_vxod_silent.CheckedChanged
+        vxod_cfg(sensor - 1).silent = CheckBox_vxod_silent.Checked
+    End Sub
+
+    Private Sub ComboBox_vxod_delay_SelectedIndexChanged(sender As Object, e As EventArgs) Handles ComboBox_vxod_delay.SelectedIndexChanged
+        vxod_cfg(sensor - 1).delay = ComboBox_vxod_delay.SelectedIndex
+    End Sub
+
+    ''' <summary>
+    ''' The character rule of the name filters (TextBox_radio_name): printable ASCII.
+    ''' </summary>
+    Private Function Text_char(ByVal i As Integer, ByVal c As String) As Boolean
+        Dim code As Integer = Asc(c)
+        Return (code >= &H20 And code <= OWNER8_PHONE_W8) Or (code >= PIN_CODE_W1 And code <= &H60) Or (code >= &H61 And code <= &H7E)
+    End Function
+
+    ''' <summary>
+    ''' Cuts the text of the box before its first character that ok refuses (ok gets the 1-based
+    ''' position and the character), then to max characters. True when the text passes as it is;
+    ''' otherwise the cut text has raised TextChanged again, and that call stores it.
+    ''' </summary>
+    Private Function Filter_text(ByVal box As TextBox, ByVal ok As Func(Of Integer, String, Boolean), ByVal max As Integer) As Boolean
+        Dim i As Integer
+        For i = 1 To Len(box.Text)
+            If Not ok(i, Mid(box.Text, i, 1)) Then
+                box.Text = Mid(box.Text, 1, i - 1)
+                Return False
+            End If
+        Next
+        If Len(box.Text) > max Then
+            box.Text = Mid(box.Text, 1, max)
+            Return False
+        End If
+        Return True
+    End Function
+
 End Class

@@ -121,6 +121,16 @@ Partial Public Class Form_main
 
     End Sub
 
+    Private Sub Button_default_Click(sender As System.Object, e As System.EventArgs) Handles Button_default.Click
+        Try
+            set_default()
+            ' The page that is open shows the factory values too.
+            If TreeView_Config.SelectedNode IsNot Nothing Then TreeView_Config_AfterSelect(TreeView_Config, Nothing)
+        Catch ex As Exception
+            MsgBox(ex.Message)
+        End Try
+    End Sub
+
     Private Sub Button_upload_Click(sender As System.Object, e As System.EventArgs) Handles Button_upload.Click
 
         Try

@@ -1,5 +1,7 @@
 Imports System.Reflection
 
+<Assembly: CollectionBehavior(DisableTestParallelization:=True)>
+
 ''' <summary>
 ''' Runs Form_main as the program does, on a UI thread of its own with a Russian culture, and
 ''' answers what its steps open: a message box is noted and closed, a file dialog gets FileName.

@@ -163,5 +163,34 @@ Partial Public Class Form_main
 
     End Sub
 
+    Private Sub Button_download_Click(sender As System.Object, e As System.EventArgs) Handles Button_download.Click
+
+        Try
+
+            Dim myDateTime As Date = System.DateTime.Now()
+
+            refresh_config()
+            Dim filename = CStr(myDateTime)
+            filename = Replace(filename, ":", "-")
+            filename = Replace(filename, " ", "-")
+            filename = Replace(filename, ".", "-")
+
+            ' The name of the read uses "_u_"; the written image, kept once the panel answers "Ok",
+            ' uses "_d_".
+            File_Name_load = Label_path.Text + "\" + Replace(HW, ".", "_") + "_" + Replace(IMEI, ".", "_") + "_" + Replace(SW, ".", "_") + "_d_" + filename + ".p_c"
+
+            ' Mode is set to 3 before "C" and the image are sent; the button stays disabled until
+            ' ReadData's download branch has the panel's answer.
+            Mode = 3
+            Button_download.Enabled = False
+            port.SendCommand("C")
+            port.SendBytes(Config)
+
+        Catch ex As Exception
+            MsgBox(ex.Message)
+        End Try
+
+    End Sub
+
 
 End Class

@@ -1,9 +1,5 @@
 ''' <summary>Editing users, wired inputs and radio sensors through the tree, as a user does it.</summary>
 Public Class EditingTests
-    Private Shared Sub Choose(ByVal form As Form_main, ByVal parent As Integer, ByVal child As Integer)
-        form.TreeView_Config.SelectedNode = form.TreeView_Config.Nodes(parent).Nodes(child)
-    End Sub
-
     ''' <summary>Saves to a file, sets factory values, opens the file again, and leaves the tree on no item.</summary>
     Private Shared Sub SaveFactoryOpen(ByVal form As Form_main)
         form.Button_save_file.PerformClick()
@@ -21,17 +17,17 @@ Public Class EditingTests
     <Fact>
     Public Sub EditUser_KeepsPhoneGroupsAndSmsThroughAFile()
         Dim session = Run(Sub(form, s)
-                              Choose(form, 0, 1)
+                              FormSession.Choose(form, 0, 1)
                               form.TextBox_phone.Text = "+380671234567"
                               form.CheckBox_owner_gr1.Checked = False
                               form.CheckBox_owner_sms.Checked = False
                               SaveFactoryOpen(form)
-                              Choose(form, 0, 1)
+                              FormSession.Choose(form, 0, 1)
                               Assert.Equal("+380671234567", form.TextBox_phone.Text)
                               Assert.False(form.CheckBox_owner_gr1.Checked)
                               Assert.True(form.CheckBox_owner_gr2.Checked)
                               Assert.False(form.CheckBox_owner_sms.Checked)
-                              Choose(form, 0, 0)
+                              FormSession.Choose(form, 0, 0)
                               Assert.Equal("", form.TextBox_phone.Text)
                           End Sub)
         Assert.Empty(session.Messages)
@@ -40,17 +36,17 @@ Public Class EditingTests
     <Fact>
     Public Sub EditInput_KeepsTextsGroupsDelayAnd24hThroughAFile()
         Dim session = Run(Sub(form, s)
-                              Choose(form, 1, 2)
+                              FormSession.Choose(form, 1, 2)
                               form.TextBox_vxod_ok.Text = "DOOR OK"
                               form.TextBox_vxod_no.Text = "DOOR OPEN"
                               form.CheckBox_vxod_gr5.Checked = True
                               form.ComboBox_vxod_delay.SelectedIndex = 2
                               form.CheckBox_vxod_24h.Checked = True
                               form.CheckBox_vxod_silent.Checked = True
-                              Choose(form, 1, 9)
+                              FormSession.Choose(form, 1, 9)
                               form.TextBox_vxod_low.Text = "BATTERY LOW"
                               SaveFactoryOpen(form)
-                              Choose(form, 1, 2)
+                              FormSession.Choose(form, 1, 2)
                               Assert.Equal("DOOR OK", form.TextBox_vxod_ok.Text)
                               Assert.Equal("DOOR OPEN", form.TextBox_vxod_no.Text)
                               Assert.True(form.CheckBox_vxod_gr1.Checked)
@@ -58,7 +54,7 @@ Public Class EditingTests
                               Assert.Equal(2, form.ComboBox_vxod_delay.SelectedIndex)
                               Assert.True(form.CheckBox_vxod_24h.Checked)
                               Assert.True(form.CheckBox_vxod_silent.Checked)
-                              Choose(form, 1, 9)
+                              FormSession.Choose(form, 1, 9)
                               Assert.Equal("BATTERY LOW", form.TextBox_vxod_low.Text)
                           End Sub)
         Assert.Empty(session.Messages)
@@ -67,14 +63,14 @@ Public Class EditingTests
     <Fact>
     Public Sub EditRadioCode_ShowsKeyFobRowsAndKeepsTheCode()
         Dim session = Run(Sub(form, s)
-                              Choose(form, 2, 3)
+                              FormSession.Choose(form, 2, 3)
                               Assert.False(form.CheckBox_brelok_arm_gr1.Visible)
                               form.TextBox_radio_code.Text = "1234ABCD"
                               Assert.True(form.CheckBox_brelok_arm_gr1.Visible)
                               Assert.EndsWith("брелок", form.Label_radio_type.Text)
                               form.CheckBox_brelok_home_gr2.Checked = True
                               SaveFactoryOpen(form)
-                              Choose(form, 2, 3)
+                              FormSession.Choose(form, 2, 3)
                               Assert.Equal("1234ABCD", form.TextBox_radio_code.Text)
                               Assert.True(form.CheckBox_brelok_home_gr2.Checked)
                           End Sub)
@@ -84,7 +80,7 @@ Public Class EditingTests
     <Fact>
     Public Sub FactorySettings_ShowFactoryValuesOnTheOpenPage()
         Dim session = Run(Sub(form, s)
-                              Choose(form, 0, 4)
+                              FormSession.Choose(form, 0, 4)
                               form.TextBox_phone.Text = "12345"
                               form.CheckBox_owner_gr8.Checked = False
                               form.TextBox_APN.Text = "internet.test"
@@ -99,19 +95,19 @@ Public Class EditingTests
     <Fact>
     Public Sub Filters_CutAtTheFirstBadCharacterAndCapTheLength()
         Run(Sub(form, s)
-                Choose(form, 0, 0)
+                FormSession.Choose(form, 0, 0)
                 form.TextBox_phone.Text = "+38a067"
                 Assert.Equal("+38", form.TextBox_phone.Text)
                 form.TextBox_phone.Text = "38+067"
                 Assert.Equal("38", form.TextBox_phone.Text)
                 form.TextBox_phone.Text = "+1234567890123456789"
                 Assert.Equal("+123456789012345", form.TextBox_phone.Text)
-                Choose(form, 1, 0)
+                FormSession.Choose(form, 1, 0)
                 form.TextBox_vxod_ok.Text = "ALARM тревога"
                 Assert.Equal("ALARM ", form.TextBox_vxod_ok.Text)
                 form.TextBox_vxod_no.Text = New String("N"c, 40)
                 Assert.Equal(30, form.TextBox_vxod_no.Text.Length)
-                Choose(form, 2, 0)
+                FormSession.Choose(form, 2, 0)
                 form.TextBox_radio_code.Text = "12ab"
                 Assert.Equal("12", form.TextBox_radio_code.Text)
                 form.TextBox_radio_code.Text = "0123456789"
@@ -119,7 +115,7 @@ Public Class EditingTests
                 form.TreeView_Config.SelectedNode = form.TreeView_Config.Nodes(6)
                 form.Button_save_file.PerformClick()
                 form.Button_open_file.PerformClick()
-                Choose(form, 0, 0)
+                FormSession.Choose(form, 0, 0)
                 Assert.Equal("+123456789012345", form.TextBox_phone.Text)
             End Sub)
     End Sub

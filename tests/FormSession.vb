@@ -43,6 +43,11 @@ Friend Class FormSession
         Loop
     End Sub
 
+    ''' <summary>Chooses an item in the settings tree, as a click on it does.</summary>
+    Public Shared Sub Choose(ByVal form As Form_main, ByVal parent As Integer, ByVal child As Integer)
+        form.TreeView_Config.SelectedNode = form.TreeView_Config.Nodes(parent).Nodes(child)
+    End Sub
+
     Private Sub Answer(ByVal main As Form)
         For Each dialog As Form In Application.OpenForms.Cast(Of Form).ToList()
             If dialog Is main Then Continue For

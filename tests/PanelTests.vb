@@ -47,7 +47,7 @@ Public Class PanelTests
             Dim session = FormSession.Run(Sub(form, s)
                                               Identify(line, form)
                                               form.TextBox_APN.Text = "internet.test"
-                                              form.TreeView_Config.SelectedNode = form.TreeView_Config.Nodes(0).Nodes(1)
+                                              FormSession.Choose(form, 0, 1)
                                               form.TextBox_phone.Text = "+380671234567"
                                               form.Button_download.PerformClick()
                                               Assert.False(form.Button_download.Enabled)
@@ -59,8 +59,8 @@ Public Class PanelTests
                                               form.Button_upload.PerformClick()
                                               FormSession.WaitFor(Function() form.Button_upload.Enabled)
                                               Assert.Equal("internet.test", form.TextBox_APN.Text)
-                                              form.TreeView_Config.SelectedNode = form.TreeView_Config.Nodes(0).Nodes(0)
-                                              form.TreeView_Config.SelectedNode = form.TreeView_Config.Nodes(0).Nodes(1)
+                                              FormSession.Choose(form, 0, 0)
+                                              FormSession.Choose(form, 0, 1)
                                               Assert.Equal("+380671234567", form.TextBox_phone.Text)
                                               Dim read = Directory.GetFiles(Folder, "X_356938035643809_1_2_3_u_*.p_c").OrderBy(Function(f) f).Last()
                                               Assert.Equal(IO.File.ReadAllBytes(line.Image), IO.File.ReadAllBytes(read))
@@ -87,9 +87,9 @@ Public Class PanelTests
         Using line As New PanelLine("X", "1.2.3")
             Dim session = FormSession.Run(Sub(form, s)
                                               Identify(line, form)
-                                              form.TreeView_Config.SelectedNode = form.TreeView_Config.Nodes(1).Nodes(0)
+                                              FormSession.Choose(form, 1, 0)
                                               form.TextBox_vxod_no.Text = "ALARM 1"
-                                              form.TreeView_Config.SelectedNode = form.TreeView_Config.Nodes(1).Nodes(1)
+                                              FormSession.Choose(form, 1, 1)
                                               form.TextBox_vxod_ok.Text = "NORMA 2"
                                               form.TabControl_main.SelectedIndex = 1
                                               form.Button_get_state.PerformClick()

@@ -8,10 +8,6 @@ Public Class SettingsTests
         Return file
     End Function
 
-    Private Shared Sub Choose(ByVal form As Form_main, ByVal parent As Integer, ByVal child As Integer)
-        form.TreeView_Config.SelectedNode = form.TreeView_Config.Nodes(parent).Nodes(child)
-    End Sub
-
     <Fact>
     Public Sub Start_OpensTheMainWindowWithFactoryValuesAndNoMessage()
         Dim session = FormSession.Run(Sub(form, s)
@@ -32,9 +28,9 @@ Public Class SettingsTests
                                           form.TextBox_APN.Text = "internet.test"
                                           form.TextBox_gprs_period.Text = "120"
                                           form.CheckBox_gprs_on.Checked = True
-                                          Choose(form, 0, 1)
+                                          FormSession.Choose(form, 0, 1)
                                           form.CheckBox_owner_ring.Checked = False
-                                          Choose(form, 1, 2)
+                                          FormSession.Choose(form, 1, 2)
                                           form.TextBox_vxod_timeout.Text = "45"
                                           form.Button_save_file.PerformClick()
                                           Assert.Equal(8193L, New FileInfo(file).Length)
@@ -43,16 +39,16 @@ Public Class SettingsTests
                                           form.TextBox_gprs_period.Text = "7"
                                           form.CheckBox_gprs_on.Checked = False
                                           form.TextBox_vxod_timeout.Text = "12"
-                                          Choose(form, 0, 1)
+                                          FormSession.Choose(form, 0, 1)
                                           form.CheckBox_owner_ring.Checked = True
                                           form.Button_open_file.PerformClick()
 
                                           Assert.Equal("internet.test", form.TextBox_APN.Text)
                                           Assert.Equal("120", form.TextBox_gprs_period.Text)
                                           Assert.True(form.CheckBox_gprs_on.Checked)
-                                          Choose(form, 1, 2)
+                                          FormSession.Choose(form, 1, 2)
                                           Assert.Equal("45", form.TextBox_vxod_timeout.Text)
-                                          Choose(form, 0, 1)
+                                          FormSession.Choose(form, 0, 1)
                                           Assert.False(form.CheckBox_owner_ring.Checked)
                                       End Sub, file)
         Assert.Empty(session.Messages)
@@ -89,11 +85,11 @@ Public Class SettingsTests
                                           form.Button_open_file.PerformClick()
                                           Assert.Equal("60", form.TextBox_Sirena_Len.Text)
                                           Assert.Equal("1234", form.TextBox_code.Text)
-                                          Choose(form, 2, 0)
+                                          FormSession.Choose(form, 2, 0)
                                           Assert.True(form.CheckBox_radio_gr1.Checked)
                                           Assert.False(form.CheckBox_radio_gr2.Checked)
                                           Assert.Equal("40", form.TextBox_radio_Tmax.Text)
-                                          Choose(form, 1, 9)
+                                          FormSession.Choose(form, 1, 9)
                                           Assert.Equal("1000", form.TextBox_filtr_len.Text)
                                           Assert.True(form.CheckBox_vxod_gr8.Checked)
                                       End Sub, file)

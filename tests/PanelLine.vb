@@ -37,5 +37,8 @@ Friend Class PanelLine
     Public Sub Dispose() Implements IDisposable.Dispose
         If Not line.HasExited Then line.Kill()
         line.WaitForExit()
+        ' A killed socat leaves its link behind.
+        IO.File.Delete(Port)
+        IO.File.Delete(Image)
     End Sub
 End Class

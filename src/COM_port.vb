@@ -58,6 +58,7 @@ Public Class COM_port
                 Array.Copy(buffer, chunk, len)
                 RaiseEvent DataReceived(chunk, len)
             Catch ex As TimeoutException
+                ' Nothing arrived within the wait: read again while the port is open.
             Catch ex As Exception
                 Exit Do
             End Try

@@ -1,7 +1,8 @@
 ''' <summary>
 ''' The serial line to the panel, over System.IO.Ports.SerialPort. Mono never raises
 ''' SerialPort.DataReceived, so a thread of this class reads what arrives and raises DataReceived
-''' for each chunk, from that thread; ReadData marshals to the UI thread itself.
+''' for each chunk on the thread that created the port, through its SynchronizationContext (the
+''' UI thread's), and waits until the handler is done.
 ''' </summary>
 Public Class COM_port
 
@@ -10,6 +11,7 @@ Public Class COM_port
 
     Private ReadOnly serial As SerialPort
     Private reader As Thread
+    Private ReadOnly creator As SynchronizationContext = SynchronizationContext.Current
 
     Public Sub New(ByVal portName As String)
         serial = New SerialPort(portName)
@@ -56,7 +58,7 @@ Public Class COM_port
                 Loop
                 Dim chunk(len - 1) As Byte
                 Array.Copy(buffer, chunk, len)
-                RaiseEvent DataReceived(chunk, len)
+                creator.Send(Sub() RaiseEvent DataReceived(chunk, len), Nothing)
             Catch ex As TimeoutException
                 ' Nothing arrived within the wait: read again while the port is open.
             Catch ex As Exception

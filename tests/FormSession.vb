@@ -3,33 +3,52 @@ Imports System.Reflection
 <Assembly: CollectionBehavior(DisableTestParallelization:=True)>
 
 ''' <summary>
-''' Runs Form_main as the program does, on a UI thread of its own with a Russian culture, and
-''' answers what its steps open: a message box is noted and closed, a file dialog gets FileName.
+''' Runs Form_main as the program does, on one UI thread with a Russian culture, and answers what
+''' its steps open: a message box is noted and closed, a file dialog gets FileName. The sessions
+''' share that thread, as the program has one: Mono's WindowsFormsSynchronizationContext hands
+''' its work to the first UI thread of the process, whichever thread installed it.
 ''' </summary>
 Friend Class FormSession
     Public ReadOnly Messages As New List(Of String)
     Public FileName As String
 
+    Private Shared ReadOnly Jobs As New Concurrent.BlockingCollection(Of Action)
+    Private Shared ReadOnly UI As Thread = StartUI()
+
+    Private Shared Function StartUI() As Thread
+        Dim worker As New Thread(Sub()
+                                     Thread.CurrentThread.CurrentCulture = New Globalization.CultureInfo("ru-RU")
+                                     For Each job In Jobs.GetConsumingEnumerable()
+                                         job()
+                                     Next
+                                 End Sub)
+        worker.IsBackground = True
+        worker.SetApartmentState(ApartmentState.STA)
+        worker.Start()
+        Return worker
+    End Function
+
     Public Shared Function Run(ByVal steps As Action(Of Form_main, FormSession), Optional ByVal fileName As String = Nothing) As FormSession
         Dim session As New FormSession With {.FileName = fileName}
         Dim failure As Exception = Nothing
-        Dim ui As New Thread(Sub()
-                                 Try
-                                     Thread.CurrentThread.CurrentCulture = New Globalization.CultureInfo("ru-RU")
-                                     Using form As New Form_main(), timer As New System.Windows.Forms.Timer With {.Interval = 50}
-                                         AddHandler timer.Tick, Sub() session.Answer(form)
-                                         timer.Start()
-                                         form.Show()
-                                         Application.DoEvents()
-                                         steps(form, session)
-                                     End Using
-                                 Catch ex As Exception
-                                     failure = ex
-                                 End Try
-                             End Sub)
-        ui.SetApartmentState(ApartmentState.STA)
-        ui.Start()
-        ui.Join()
+        Using done As New ManualResetEventSlim()
+            Jobs.Add(Sub()
+                         Try
+                             Using form As New Form_main(), timer As New System.Windows.Forms.Timer With {.Interval = 50}
+                                 AddHandler timer.Tick, Sub() session.Answer(form)
+                                 timer.Start()
+                                 form.Show()
+                                 Application.DoEvents()
+                                 steps(form, session)
+                             End Using
+                         Catch ex As Exception
+                             failure = ex
+                         Finally
+                             done.Set()
+                         End Try
+                     End Sub)
+            done.Wait()
+        End Using
         If failure IsNot Nothing Then Throw New Exception(failure.ToString())
         Return session
     End Function

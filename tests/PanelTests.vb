@@ -91,9 +91,14 @@ Public Class PanelTests
                                               form.TextBox_vxod_no.Text = "ALARM 1"
                                               FormSession.Choose(form, 1, 1)
                                               form.TextBox_vxod_ok.Text = "NORMA 2"
+                                              ' Started from the Monitoring tab, the Logging tab never shown: each packet
+                                              ' must still be handled on the form's thread.
+                                              Dim packetThreads As New List(Of Thread)
+                                              AddHandler form.Label_GSM_level.TextChanged, Sub() packetThreads.Add(Thread.CurrentThread)
                                               form.TabControl_main.SelectedIndex = 1
                                               form.Button_get_state.PerformClick()
                                               FormSession.WaitFor(Function() form.Label_GSM_level.Text.Contains("RSSI"))
+                                              Assert.All(packetThreads, Sub(t) Assert.Same(Thread.CurrentThread, t))
                                               Assert.Equal("Уровень GSM: СРЕДНИЙ, RSSI=14 ( -82dBm)", form.Label_GSM_level.Text)
                                               Assert.Equal("ALARM 1", form.Label_input_1_state.Text)
                                               Assert.Equal(Color.Red, form.Label_input_1_state.BackColor)

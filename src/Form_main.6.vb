@@ -224,8 +224,11 @@ Partial Public Class Form_main
                     result = Mid(result, 1, Start - 1)
                     Label_GSM_level.Text = "Уровень GSM: "
                     ' Example: "+CSQ: 23,99" gives 23, which is above 17, so the level is high at
-                    ' -110 + 2*23 = -64 dBm. A value of zero or less is shown as no network.
-                    If CInt(result) > 17 Then
+                    ' -110 + 2*23 = -64 dBm. A value of zero or less, or 99 (level not known), is
+                    ' shown as no network.
+                    If CInt(result) = 99 Then
+                        Label_GSM_level.Text = Label_GSM_level.Text & "НЕТ СЕТИ, RSSI=" & result
+                    ElseIf CInt(result) > 17 Then
                         Label_GSM_level.Text = Label_GSM_level.Text & "ВЫСОКИЙ, RSSI=" & result & " ( " & (-110 + 2 * CInt(result)) & "dBm)"
                     ElseIf CInt(result) > 9 Then
                         Label_GSM_level.Text = Label_GSM_level.Text & "СРЕДНИЙ, RSSI=" & result & " ( " & (-110 + 2 * CInt(result)) & "dBm)"
@@ -441,12 +444,13 @@ Partial Public Class Form_main
     Private Sub Button_start_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button_start.Click
         Try
 
-            ' DateTime converts to text using the current culture. Colons, spaces and dots become
-            ' "-" so the stamp is valid in a file name.
+            ' DateTime converts to text using the current culture. Colons, spaces, dots and slashes
+            ' become "-" so the stamp is valid in a file name.
             Dim TimeDate As DateTime = DateTime.Now
             Dim str As String = Replace(TimeDate, ":", "-")
             str = Replace(str, " ", "-")
             str = Replace(str, ".", "-")
+            str = Replace(str, "/", "-")
 
             ' Dots in HW, IMEI and SW become "_", so the only dot in the file name is the one
             ' before "txt".
@@ -490,6 +494,7 @@ Partial Public Class Form_main
             Dim str As String = Replace(TimeDate, ":", "-")
             str = Replace(str, " ", "-")
             str = Replace(str, ".", "-")
+            str = Replace(str, "/", "-")
 
             File_Name_log = Label_path.Text & "\" & Replace(HW, ".", "_") & "_" & Replace(IMEI, ".", "_") & "_" & Replace(SW, ".", "_") & "_log_" & str & ".txt"
             Mode = 0

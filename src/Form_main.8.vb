@@ -86,11 +86,12 @@ Partial Public Class Form_main
 
             refresh_config()
             ' CStr gives the date in the current culture's format; the replacements below strip
-            ' ":", spaces and dots from it.
+            ' ":", spaces, dots and slashes from it.
             Dim filename = CStr(myDateTime)
             filename = Replace(filename, ":", "-")
             filename = Replace(filename, " ", "-")
             filename = Replace(filename, ".", "-")
+            filename = Replace(filename, "/", "-")
 
             ' Dots in HW, IMEI and SW become underscores, e.g. HW "2.1" gives "2_1", so only the
             ' extension's dot remains.
@@ -105,7 +106,7 @@ Partial Public Class Form_main
             If SaveFileDialog1.ShowDialog() = System.Windows.Forms.DialogResult.OK Then
 
                 Using fsSource As New FileStream(SaveFileDialog1.FileName,
-                                                 FileMode.OpenOrCreate)
+                                                 FileMode.Create)
 
 
                     fsSource.Write(Config, 0, Config.Length)
@@ -145,6 +146,7 @@ Partial Public Class Form_main
             filename = Replace(filename, ":", "-")
             filename = Replace(filename, " ", "-")
             filename = Replace(filename, ".", "-")
+            filename = Replace(filename, "/", "-")
 
             ' The name matches the save pattern but uses "_u_" instead of "_s_" and adds ".p_c"
             ' itself, since no dialog supplies the extension.
@@ -174,6 +176,7 @@ Partial Public Class Form_main
             filename = Replace(filename, ":", "-")
             filename = Replace(filename, " ", "-")
             filename = Replace(filename, ".", "-")
+            filename = Replace(filename, "/", "-")
 
             ' The name of the read uses "_u_"; the written image, kept once the panel answers "Ok",
             ' uses "_d_".

@@ -3,10 +3,11 @@ Imports System.Reflection
 <Assembly: CollectionBehavior(DisableTestParallelization:=True)>
 
 ''' <summary>
-''' Runs Form_main as the program does, on one UI thread with a Russian culture, and answers what
-''' its steps open: a message box is noted and closed, a file dialog gets FileName. The sessions
-''' share that thread, as the program has one: Mono's WindowsFormsSynchronizationContext hands
-''' its work to the first UI thread of the process, whichever thread installed it.
+''' Runs Form_main as the program does, on one UI thread, each time in a Russian culture, and
+''' answers what its steps open: a message box is noted and closed, a file dialog gets FileName.
+''' The sessions share that thread, as the program has one: Mono's
+''' WindowsFormsSynchronizationContext hands its work to the first UI thread of the process,
+''' whichever thread installed it.
 ''' </summary>
 Friend Class FormSession
     Public ReadOnly Messages As New List(Of String)
@@ -17,7 +18,6 @@ Friend Class FormSession
 
     Private Shared Function StartUI() As Thread
         Dim worker As New Thread(Sub()
-                                     Thread.CurrentThread.CurrentCulture = New Globalization.CultureInfo("ru-RU")
                                      For Each job In Jobs.GetConsumingEnumerable()
                                          job()
                                      Next
@@ -34,6 +34,7 @@ Friend Class FormSession
         Using done As New ManualResetEventSlim()
             Jobs.Add(Sub()
                          Try
+                             Thread.CurrentThread.CurrentCulture = New Globalization.CultureInfo("ru-RU")
                              Using form As New Form_main(), timer As New System.Windows.Forms.Timer With {.Interval = 50}
                                  AddHandler timer.Tick, Sub() session.Answer(form)
                                  timer.Start()

@@ -46,6 +46,8 @@ Public Class PanelTests
         Using line As New PanelLine("X", "1.2.3")
             Dim session = FormSession.Run(Sub(form, s)
                                               Identify(line, form)
+                                              ' A culture whose dates have slashes: the files still land in the folder.
+                                              Thread.CurrentThread.CurrentCulture = New Globalization.CultureInfo("en-US")
                                               form.TextBox_APN.Text = "internet.test"
                                               FormSession.Choose(form, 0, 1)
                                               form.TextBox_phone.Text = "+380671234567"
@@ -96,6 +98,7 @@ Public Class PanelTests
                                               Dim packetThreads As New List(Of Thread)
                                               AddHandler form.Label_GSM_level.TextChanged, Sub() packetThreads.Add(Thread.CurrentThread)
                                               form.TabControl_main.SelectedIndex = 1
+                                              Thread.CurrentThread.CurrentCulture = New Globalization.CultureInfo("en-US")
                                               form.Button_get_state.PerformClick()
                                               FormSession.WaitFor(Function() form.Label_GSM_level.Text.Contains("RSSI"))
                                               Assert.All(packetThreads, Sub(t) Assert.Same(Thread.CurrentThread, t))
@@ -115,6 +118,23 @@ Public Class PanelTests
                                               Assert.True(logged > 0)
                                               FormSession.WaitFor(Function() False, 2)
                                               Assert.Equal(logged, New FileInfo(log).Length)
+                                          End Sub)
+            Assert.Empty(session.Messages)
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub Monitoring_ShowsNoNetworkForAnUnknownLevel()
+        ' RSSI 99: the modem does not know the level.
+        Using line As New PanelLine("EXEC:mono " & PanelLine.Stubs & "/panel.exe {0} X 356938035643809 1.2.3 99 00000000 00000000 00000000")
+            Dim session = FormSession.Run(Sub(form, s)
+                                              Identify(line, form)
+                                              form.TabControl_main.SelectedIndex = 2
+                                              Thread.CurrentThread.CurrentCulture = New Globalization.CultureInfo("en-US")
+                                              form.Button_start.PerformClick()
+                                              FormSession.WaitFor(Function() form.Label_GSM_level.Text.Contains("RSSI"))
+                                              form.Button_stop.PerformClick()
+                                              Assert.Equal("Уровень GSM: НЕТ СЕТИ, RSSI=99", form.Label_GSM_level.Text)
                                           End Sub)
             Assert.Empty(session.Messages)
         End Using

@@ -16,8 +16,8 @@ Partial Public Class Form_main
         Dim checksum As Byte
         ' Any exception below jumps straight to the Catch. Typical causes are non-numeric text in
         ' a numeric box, a value outside 0 to 255 given to CByte, or a bad hex digit in a sensor
-        ' code. The bytes written so far stay in Config, the rest keep the fill values, and the
-        ' checksum at 8192 is not recomputed for this pass.
+        ' code. The Catch passes it on, so the caller shows it and neither saves nor sends the
+        ' half-built image, whose checksum at 8192 is not recomputed for this pass.
         Try
 
             ' The first half, 0 to 4096, is cleared, so unused parts of the fixed-address tables
@@ -2305,9 +2305,8 @@ Partial Public Class Form_main
             Config(8192) = checksum
 
         Catch ex As Exception
-            ' Only the message is shown. The partly built image stays in Config, and this method
-            ' sets no flag telling the caller that the build stopped early.
-            MsgBox(ex.Message)
+            ' The caller shows the message and stops, as the partly built image stays in Config.
+            Throw
         End Try
 
     End Sub

@@ -73,6 +73,18 @@ Public Class SettingsTests
     Private Const APN_ADDRESS As Integer = &HFA0
 
     <Fact>
+    Public Sub SaveFile_WritesNothingWhenAValueCannotBeStored()
+        Dim file = NewFile("unstored.p_c")
+        Dim session = FormSession.Run(Sub(form, s)
+                                          ' Typed over, the protocol box has no item chosen.
+                                          form.ComboBox_protocol.SelectedIndex = -1
+                                          form.Button_save_file.PerformClick()
+                                          Assert.False(IO.File.Exists(file))
+                                      End Sub, file)
+        Assert.Single(session.Messages)
+    End Sub
+
+    <Fact>
     Public Sub FactoryValues_LeaveOutEveryKeyedRecordAndComeBackFromAFile()
         Dim file = NewFile("factory.p_c")
         Dim session = FormSession.Run(Sub(form, s)

@@ -136,14 +136,14 @@ Partial Public Class Form_main
                         End If
                     End If
                 Next n
-                ' An empty box or a lone sign is left as typed so the user can go on typing. CInt
+                ' An empty box or a lone sign is left as typed so the user can go on typing. CDbl
                 ' is not called on it, because it would throw.
                 If (tmp = "-") Or (tmp = "+") Or (tmp = "") Then
                 Else
-                    ' Or does not short-circuit, so CInt runs before the length test. A pasted
-                    ' digit run beyond the Integer range throws an overflow, the Catch reports it,
-                    ' and nothing is stored on that pass.
-                    If (CInt(tmp) > 125) Or (CInt(tmp) < -55) Or (Len(tmp) > 3) Then
+                    ' Or does not short-circuit, so CDbl runs before the length test. It takes a
+                    ' pasted digit run beyond the Integer range, which falls back to 5 like any
+                    ' other value out of range.
+                    If (CDbl(tmp) > 125) Or (CDbl(tmp) < -55) Or (Len(tmp) > 3) Then
                         TextBox_radio_Tmin.Text = 5
                     End If
                 End If
@@ -195,7 +195,7 @@ Partial Public Class Form_main
                 Next n
                 If (tmp = "-") Or (tmp = "+") Or (tmp = "") Then
                 Else
-                    If (CInt(tmp) > 125) Or (CInt(tmp) < -55) Or (Len(tmp) > 3) Then
+                    If (CDbl(tmp) > 125) Or (CDbl(tmp) < -55) Or (Len(tmp) > 3) Then
                         TextBox_radio_Tmax.Text = T_MAX
                     End If
                 End If
@@ -245,7 +245,7 @@ Partial Public Class Form_main
                 Next n
                 If (tmp = "-") Or (tmp = "+") Or (tmp = "") Then
                 Else
-                    If (CInt(tmp) > 125) Or (CInt(tmp) < -55) Or (Len(tmp) > 3) Then
+                    If (CDbl(tmp) > 125) Or (CDbl(tmp) < -55) Or (Len(tmp) > 3) Then
                         TextBox_radio_Tn.Text = "99"
                     End If
                 End If
@@ -406,7 +406,7 @@ Partial Public Class Form_main
                 Else
                     ' The accepted range is -55 to 125 with at most three characters, so "+100" is
                     ' replaced by 5 even though it is in range.
-                    If (CInt(tmp) > 125) Or (CInt(tmp) < -55) Or (Len(tmp) > 3) Then
+                    If (CDbl(tmp) > 125) Or (CDbl(tmp) < -55) Or (Len(tmp) > 3) Then
                         TextBox_termo_Tmin.Text = 5
                     End If
                 End If

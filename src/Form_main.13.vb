@@ -38,11 +38,10 @@ Partial Public Class Form_main
                 Next
                 If (str_t = "-" Or str_t = "+" Or str_t = "") Then
                 Else
-                    ' VB's Or does not short-circuit, so CInt runs before the length test. A digit
-                    ' run too long for Integer makes CInt throw, and the Catch shows its message
-                    ' instead of restoring T_MAX. "0125" passes the range test but fails the
-                    ' length test and reverts.
-                    If (CInt(str_t) > 125 Or CInt(str_t) < -55 Or Len(str_t) > 3) Then
+                    ' VB's Or does not short-circuit, so CDbl runs before the length test. It takes
+                    ' a digit run too long for Integer, which reverts to T_MAX. "0125" passes the
+                    ' range test but fails the length test and reverts.
+                    If (CDbl(str_t) > 125 Or CDbl(str_t) < -55 Or Len(str_t) > 3) Then
                         TextBox_termo_Tmax.Text = T_MAX
                     End If
                 End If
@@ -86,7 +85,7 @@ Partial Public Class Form_main
                 Next
                 If (str_t = "-" Or str_t = "+" Or str_t = "") Then
                 Else
-                    If (CInt(str_t) > 125 Or CInt(str_t) < -55 Or Len(str_t) > 3) Then
+                    If (CDbl(str_t) > 125 Or CDbl(str_t) < -55 Or Len(str_t) > 3) Then
                         TextBox_termo_Tn.Text = "99"
                     End If
                 End If
@@ -269,9 +268,8 @@ Partial Public Class Form_main
                     TextBox_gprs_period.Text = "0"
                 Else
                     ' The period must fit in 16 bits: 65535 is kept, while 65536 or "70000" resets
-                    ' to "0". A digit string too long for Integer makes CInt throw, and the Catch
-                    ' shows its message.
-                    If CInt(str) > &HFFFF Then
+                    ' to "0", and so does a digit string too long for Integer.
+                    If CDbl(str) > &HFFFF Then
                         TextBox_gprs_period.Text = "0"
                     End If
                 End If

@@ -109,10 +109,9 @@ Partial Public Class Form_main
                 If (buff = "") Then
                     TextBox_Port1.Text = "80"
                 Else
-                    ' Values above 65535 fall back to 80. A digit string too long for Integer
-                    ' makes CInt throw, and the message box shows the error while the text stays
-                    ' as typed.
-                    If (CInt(buff) > 65535) Then TextBox_Port1.Text = "80"
+                    ' Values above 65535 fall back to 80, a digit string too long for Integer
+                    ' too.
+                    If (CDbl(buff) > 65535) Then TextBox_Port1.Text = "80"
                 End If
             Else
             End If
@@ -141,7 +140,7 @@ Partial Public Class Form_main
                 If (buff = "") Then
                     TextBox_Sirena_Len.Text = "60"
                 Else
-                    If (CInt(buff) > 65535) Then TextBox_Sirena_Len.Text = "60"
+                    If (CDbl(buff) > 65535) Then TextBox_Sirena_Len.Text = "60"
                 End If
             Else
                 ' This branch is only reached when the box is empty, so clearing the box refills
@@ -183,7 +182,7 @@ Partial Public Class Form_main
                         TextBox_filtr_len.Text = "10"
                     End If
                 Else
-                    If (CInt(buff) > 65535) Then
+                    If (CDbl(buff) > 65535) Then
                         If (sensor = devision) Then
                             TextBox_filtr_len.Text = "1000"
                         Else
@@ -230,7 +229,7 @@ Partial Public Class Form_main
                 If (buff = "") Then
                     TextBox_filtr_AKB_len.Text = "6000"
                 Else
-                    If (CInt(buff) > 65535) Then TextBox_filtr_AKB_len.Text = "6000"
+                    If (CDbl(buff) > 65535) Then TextBox_filtr_AKB_len.Text = "6000"
                 End If
             Else
                 If (buff = "") Then TextBox_filtr_AKB_len.Text = "6000"
@@ -265,7 +264,7 @@ Partial Public Class Form_main
                 Else
                     ' The upper limit here is IN_7_8_GROUP_W, not 65535. Anything above it resets
                     ' to 30.
-                    If (CInt(buff) > IN_7_8_GROUP_W) Then TextBox_vxod_timeout.Text = "30"
+                    If (CDbl(buff) > IN_7_8_GROUP_W) Then TextBox_vxod_timeout.Text = "30"
                 End If
             Else
                 If (buff = "") Then TextBox_vxod_timeout.Text = "30"
@@ -298,7 +297,7 @@ Partial Public Class Form_main
                 Else
                     ' This uses the same limit and fallback as the wired-input timeout, but the
                     ' value is stored in radio_cfg.
-                    If (CInt(buff) > IN_7_8_GROUP_W) Then TextBox_radio_timeout.Text = "30"
+                    If (CDbl(buff) > IN_7_8_GROUP_W) Then TextBox_radio_timeout.Text = "30"
                 End If
             Else
                 If (buff = "") Then TextBox_radio_timeout.Text = "30"
@@ -344,7 +343,7 @@ Partial Public Class Form_main
                     TextBox_output_len.Text = "0"
                 Else
                     ' &HFFFF is 65535, the same limit used for the other 16-bit fields.
-                    If (CInt(buff) > &HFFFF) Then TextBox_output_len.Text = "0"
+                    If (CDbl(buff) > &HFFFF) Then TextBox_output_len.Text = "0"
                 End If
             Else
                 If (buff = "") Then TextBox_output_len.Text = "0"

@@ -44,10 +44,9 @@ Partial Public Class Form_main
                         Exit For
                     End If
                 Next i
-                ' A digit string beyond the Integer range, such as "99999999999", makes CInt throw
-                ' OverflowException. The Catch below handles it, and the box keeps the text as
-                ' typed.
-                If text_i = "" Then TextBox_balance_level.Text = "0" Else If CInt(text_i) > 65535 Then TextBox_balance_level.Text = "0"
+                ' A digit string beyond the Integer range, such as "99999999999", is over 65535
+                ' too and resets to "0".
+                If text_i = "" Then TextBox_balance_level.Text = "0" Else If CDbl(text_i) > 65535 Then TextBox_balance_level.Text = "0"
             Else
                 ' This branch runs only for an empty box, so clearing the field puts "0" back at
                 ' once.
@@ -94,7 +93,7 @@ Partial Public Class Form_main
                         Exit For
                     End If
                 Next i
-                If text_i = "" Then TextBox_jumming_beep.Text = "0" Else If CInt(text_i) > IN_7_8_GROUP_W Then TextBox_jumming_beep.Text = "0"
+                If text_i = "" Then TextBox_jumming_beep.Text = "0" Else If CDbl(text_i) > IN_7_8_GROUP_W Then TextBox_jumming_beep.Text = "0"
             Else
                 If text_i = "" Then TextBox_jumming_beep.Text = "0"
             End If
@@ -121,7 +120,7 @@ Partial Public Class Form_main
                         Exit For
                     End If
                 Next i
-                If text_i = "" Then TextBox_external_bbp.Text = "0" Else If CInt(text_i) > IN_7_8_GROUP_W Then TextBox_external_bbp.Text = "0"
+                If text_i = "" Then TextBox_external_bbp.Text = "0" Else If CDbl(text_i) > IN_7_8_GROUP_W Then TextBox_external_bbp.Text = "0"
             Else
                 If text_i = "" Then TextBox_external_bbp.Text = "0"
             End If
@@ -196,7 +195,7 @@ Partial Public Class Form_main
                         Exit For
                     End If
                 Next i
-                If text_i = "" Or text_i = "0" Then TextBox_radio_hyst.Text = "2" Else If CInt(text_i) > IN_7_8_GROUP_W Then TextBox_radio_hyst.Text = "2"
+                If text_i = "" Or text_i = "0" Then TextBox_radio_hyst.Text = "2" Else If CDbl(text_i) > IN_7_8_GROUP_W Then TextBox_radio_hyst.Text = "2"
             Else
                 If text_i = "" Or text_i = "0" Then TextBox_radio_hyst.Text = "2"
             End If
@@ -229,7 +228,7 @@ Partial Public Class Form_main
                         Exit For
                     End If
                 Next i
-                If text_i = "" Or text_i = "0" Then TextBox_termo_hyst.Text = "2" Else If CInt(text_i) > IN_7_8_GROUP_W Then TextBox_termo_hyst.Text = "2"
+                If text_i = "" Or text_i = "0" Then TextBox_termo_hyst.Text = "2" Else If CDbl(text_i) > IN_7_8_GROUP_W Then TextBox_termo_hyst.Text = "2"
             Else
                 If text_i = "" Or text_i = "0" Then TextBox_termo_hyst.Text = "2"
             End If

@@ -114,9 +114,9 @@ Partial Public Class Form_main
                 If data = "" Then
                     TextBox_Port2.Text = ""
                 Else
-                    ' Values above 65535 clear the field. A digit string beyond the Integer range
-                    ' makes CInt throw, and the Catch below shows that message.
-                    If (CInt(data) > 65535) Then
+                    ' Values above 65535 clear the field, a digit string beyond the Integer range
+                    ' too.
+                    If (CDbl(data) > 65535) Then
                         TextBox_Port2.Text = ""
                     End If
                 End If

@@ -16,7 +16,7 @@ dotnet build "$top/src" -v q -nologo
 [ "${1:-}" = --build ] && exit 0
 
 port=${1:-/dev/ttyUSB0}
-hw=${2:-$(sed -n 's/.*ComboBox_device_type.Items.AddRange(New Object() {"\([^"]*\)".*/\1/p' "$top/src/Form_main.2.Designer.vb")}
+hw=${2:-$(sed -n 's/.*ComboBox_device_type.Items.AddRange(New Object() {"\([^"]*\)".*/\1/p' "$top/src/Form_main.MonitoringPages.Designer.vb")}
 imei=${3:-356938035643809}
 sw=${4:-1.2.3}
 socat pty,raw,echo=0,link="$port" \

@@ -14,13 +14,13 @@ Partial Public Class Form_main
     ''' <summary>
     ''' Runs for every received packet. A call from another thread is re-posted to the UI thread
     ''' with Invoke, so the UI work happens only on that second pass. Mode is read again before each
-    ''' block, so a handler that switches Mode to 5 keeps later blocks from acting on the same
-    ''' packet.
+    ''' block, so a handler that switches Mode to UsbIdleMode keeps later blocks from acting on the
+    ''' same packet.
     ''' </summary>
     Private Sub ReadData(ByVal RXBuffer() As Byte, ByVal len As Integer)
         Try
             ' Only "Ok", "No" and "Er" are translated; any other reply is shown as received.
-            If Mode = 3 Then                                        'Если записываем настройки в прибор
+            If Mode = DownloadConfigMode Then                                        'Если записываем настройки в прибор
                 If Button_download.InvokeRequired Then
                     Dim d As New ReadDataCallback(AddressOf ReadData)
                     Me.Invoke(d, New Object() {RXBuffer, len})
@@ -40,15 +40,15 @@ Partial Public Class Form_main
                         MS = "ОШИБКА ЗАПИСИ В ПАМЯТЬ ПРИБОРА!!!"
                     End If
                     MsgBox(MS)
-                    ' Mode goes to 5 before "e" is sent, so no reply to it reaches a handler.
-                    Mode = 5
-                    port.SendCommand("e")
+                    ' Mode goes to UsbIdleMode before "e" is sent, so no reply to it reaches a handler.
+                    Mode = UsbIdleMode
+                    port.SendCommand(UsbIdle_Command)
                     Button_download.Enabled = True
                 End If
 
             End If
 
-            If Mode = 2 Then                            'если считываем настройки 
+            If Mode = UploadConfigMode Then                            'если считываем настройки 
                 If Button_upload.InvokeRequired Then
                     Dim d As New ReadDataCallback(AddressOf ReadData)
                     Me.Invoke(d, New Object() {RXBuffer, len})
@@ -65,8 +65,8 @@ Partial Public Class Form_main
                         ' The read is complete at 8193 bytes. The file is then opened from its
                         ' start, and up to Config.Length bytes go into Config.
                         If fs.Length >= 8193 Then
-                            Mode = 5
-                            port.SendCommand("e")
+                            Mode = UsbIdleMode
+                            port.SendCommand(UsbIdle_Command)
                             fs.Read(Config, 0, Config.Length)
                             ' The settings are shown only when the checksum passes. On failure the
                             ' button is still re-enabled.
@@ -84,7 +84,7 @@ Partial Public Class Form_main
                 End If
             End If
 
-            If Mode = 4 Then                                    'Если считываем состояние входов
+            If Mode = StateMode Then                                    'Если считываем состояние входов
                 If Label_state.InvokeRequired Then
                     Dim d As New ReadDataCallback(AddressOf ReadData)
                     Me.Invoke(d, New Object() {RXBuffer, len})
@@ -93,16 +93,16 @@ Partial Public Class Form_main
                 End If
             End If
 
-            If Mode = 1 Or Mode = 6 Or Mode = 7 Then         'Если считываем версию устройства
+            If Mode = SWConfigMode Or Mode = HandshakeMode Or Mode = IMEIMode Then         'Если считываем версию устройства
                 If Label_version.InvokeRequired Then
                     Dim d As New ReadDataCallback(AddressOf ReadData)
                     Me.Invoke(d, New Object() {RXBuffer, len})
                 Else
                     Dim Str_temp As String = ""
-                    ' The identity is read as a chain: HW (Mode 6), then "I" for IMEI (Mode 7),
-                    ' then "h" for SW (Mode 1). The HW step overwrites Label_version and the next
-                    ' two append to it, so this order must be kept.
-                    If Mode = 6 Then                         'считывание информации об устройстве: hardware
+                    ' The identity is read as a chain: HW (HandshakeMode), then "I" for IMEI
+                    ' (IMEIMode), then "h" for SW (SWConfigMode). The HW step overwrites
+                    ' Label_version and the next two append to it, so this order must be kept.
+                    If Mode = HandshakeMode Then                         'считывание информации об устройстве: hardware
                         HW = Encoding.ASCII.GetString(RXBuffer, 0, len)
                         ' "HW:MIDALIO-U2" becomes "MIDALIO-U2". A reply without the prefix, or
                         ' with nothing after it, becomes "_".
@@ -124,9 +124,9 @@ Partial Public Class Form_main
 
                         ' Mode changes before the command is sent so that its reply lands in the
                         ' IMEI branch.
-                        Mode = 7
-                        port.SendCommand("I")                       'считывание информации об устройстве: IMEI
-                    ElseIf Mode = 7 Then
+                        Mode = IMEIMode
+                        port.SendCommand(IMEI_Command)                       'считывание информации об устройстве: IMEI
+                    ElseIf Mode = IMEIMode Then
                         IMEI = Encoding.ASCII.GetString(RXBuffer, 0, len)
                         ' The same prefix rule applies: "IMEI:" followed by at least one
                         ' character, otherwise "_".
@@ -138,8 +138,8 @@ Partial Public Class Form_main
 
                         Label_version.Text = Label_version.Text & ", IMEI: " & IMEI
 
-                        Mode = 1
-                        port.SendCommand("h")                       'считывание информации об устройстве: SW
+                        Mode = SWConfigMode
+                        port.SendCommand(SW_Command)                       'считывание информации об устройстве: SW
                     Else
                         SW = Encoding.ASCII.GetString(RXBuffer, 0, len)
                         If Mid(SW, 1, 3) = "SW:" And SW.Length > 3 Then
@@ -158,7 +158,7 @@ Partial Public Class Form_main
                 End If
             End If
 
-            If Mode = 0 Then                                     'Если читаем информацию с прибора
+            If Mode = DebugMode Then                                     'Если читаем информацию с прибора
                 If RichTextBox1.InvokeRequired Then
                     Dim d As New ReadDataCallback(AddressOf ReadData)
                     Me.Invoke(d, New Object() {RXBuffer, len})
@@ -456,8 +456,8 @@ Partial Public Class Form_main
             ' before "txt".
             File_Name_log = Label_path.Text & "\" & Replace(HW, ".", "_") & "_" & Replace(IMEI, ".", "_") & "_" & Replace(SW, ".", "_") & "_log_" & str & ".txt"
             ' Mode is set before "d" is sent, so the first reply already goes to the log branch.
-            Mode = 0
-            port.SendCommand("d")
+            Mode = DebugMode
+            port.SendCommand(Debug_Command)
             Button_start.Enabled = False
             Button_get_state.Enabled = False
             Button_stop.Enabled = True
@@ -470,9 +470,9 @@ Partial Public Class Form_main
 
     Private Sub Button_stop_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button_stop.Click
         Try
-            ' After "e", Mode 5 makes ReadData ignore any further packets.
-            Mode = 5
-            port.SendCommand("e")
+            ' After "e", UsbIdleMode makes ReadData ignore any further packets.
+            Mode = UsbIdleMode
+            port.SendCommand(UsbIdle_Command)
             Button_start.Enabled = True
             Button_get_state.Enabled = True
             Button_stop.Enabled = False
@@ -497,8 +497,8 @@ Partial Public Class Form_main
             str = Replace(str, "/", "-")
 
             File_Name_log = Label_path.Text & "\" & Replace(HW, ".", "_") & "_" & Replace(IMEI, ".", "_") & "_" & Replace(SW, ".", "_") & "_log_" & str & ".txt"
-            Mode = 0
-            port.SendCommand("d")
+            Mode = DebugMode
+            port.SendCommand(Debug_Command)
             Button_start.Enabled = False
             Button_get_state.Enabled = False
             Button_stop.Enabled = True

@@ -172,8 +172,8 @@ Partial Public Class Form_main
         Try
             ' Mode is set before the command is sent. If SendCommand throws, the buttons below
             ' keep their current state.
-            Mode = 5
-            port.SendCommand("e")
+            Mode = UsbIdleMode
+            port.SendCommand(UsbIdle_Command)
 
             ' After the stop command, start and get-state can be used again, and both stop buttons
             ' are disabled.

@@ -82,11 +82,11 @@ Partial Public Class Form_main
 
                 ' Mode is set before each send, so it already holds the new value by the time a
                 ' reply can arrive.
-                Mode = 5
-                port.SendCommand("e")
+                Mode = UsbIdleMode
+                port.SendCommand(UsbIdle_Command)
 
-                Mode = 6
-                port.SendCommand("R") 'отправляем команду вернуть параметры последние.
+                Mode = HandshakeMode
+                port.SendCommand(Handshake_Command) 'отправляем команду вернуть параметры последние.
 
             End If
 

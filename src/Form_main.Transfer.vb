@@ -152,10 +152,10 @@ Partial Public Class Form_main
             ' itself, since no dialog supplies the extension.
             File_Name_load = Label_path.Text + "\" + Replace(HW, ".", "_") + "_" + Replace(IMEI, ".", "_") + "_" + Replace(SW, ".", "_") + "_u_" + filename + ".p_c"
 
-            ' Mode is set to 2 before "U" is sent, so it is already in place when the device
-            ' replies.
-            Mode = 2
-            port.SendCommand("U")
+            ' Mode is set to UploadConfigMode before "U" is sent, so it is already in place when the
+            ' device replies.
+            Mode = UploadConfigMode
+            port.SendCommand(UploadConfig_Command)
 
 
         Catch ex As Exception
@@ -182,11 +182,11 @@ Partial Public Class Form_main
             ' uses "_d_".
             File_Name_load = Label_path.Text + "\" + Replace(HW, ".", "_") + "_" + Replace(IMEI, ".", "_") + "_" + Replace(SW, ".", "_") + "_d_" + filename + ".p_c"
 
-            ' Mode is set to 3 before "C" and the image are sent; the button stays disabled until
-            ' ReadData's download branch has the panel's answer.
-            Mode = 3
+            ' Mode is set to DownloadConfigMode before "C" and the image are sent; the button stays
+            ' disabled until ReadData's download branch has the panel's answer.
+            Mode = DownloadConfigMode
             Button_download.Enabled = False
-            port.SendCommand("C")
+            port.SendCommand(DownloadConfig_Command)
             port.SendBytes(Config)
 
         Catch ex As Exception

@@ -98,7 +98,6 @@ Partial Public Class Form_main
                     Dim d As New ReadDataCallback(AddressOf ReadData)
                     Me.Invoke(d, New Object() {RXBuffer, len})
                 Else
-                    Dim Str_temp As String = ""
                     ' The identity is read as a chain: HW (HandshakeMode), then "I" for IMEI
                     ' (IMEIMode), then "h" for SW (SWConfigMode). The HW step overwrites
                     ' Label_version and the next two append to it, so this order must be kept.
@@ -165,14 +164,9 @@ Partial Public Class Form_main
                 Else
                     ' The raw bytes are logged before any parsing, so the packet is in the file
                     ' whatever the parsing does.
-                    Dim fs As New FileStream(File_Name_log, FileMode.Append)
-                    Try
+                    Using fs As New FileStream(File_Name_log, FileMode.Append)
                         fs.Write(RXBuffer, 0, len)
-                    Finally
-                        If Not fs Is Nothing Then
-                            CType(fs, IDisposable).Dispose()
-                        End If
-                    End Try
+                    End Using
 
                     Label_current_data.Text = Encoding.ASCII.GetString(RXBuffer, 0, len)
                     Monitoring_midalio(Label_current_data.Text)
@@ -431,7 +425,6 @@ Partial Public Class Form_main
     Private Sub Find_Ports()
         Try
             ComboBox_port.Items.Clear()
-            Dim Port_Com As New IO.Ports.SerialPort()
             For Each str As String In IO.Ports.SerialPort.GetPortNames
                 ComboBox_port.Items.Add(str)
                 ComboBox_port.SelectedIndex = 0

@@ -58,13 +58,13 @@ Partial Public Class Form_main
                     ' gives Math.Round(4096*100/8193) = 50%.
                     Using fs As New FileStream(File_Name_load, FileMode.Append)    'считанные настройки пишем в файл
                         fs.Write(RXBuffer, 0, len)
-                        Button_upload.Text = Math.Round(fs.Length * 100 / 8193) & "%"
+                        Button_upload.Text = Math.Round(fs.Length * 100 / Config_len) & "%"
                     End Using
 
                     Using fs As FileStream = File.OpenRead(File_Name_load)
                         ' The read is complete at 8193 bytes. The file is then opened from its
                         ' start, and up to Config.Length bytes go into Config.
-                        If fs.Length >= 8193 Then
+                        If fs.Length >= Config_len Then
                             Mode = UsbIdleMode
                             port.SendCommand(UsbIdle_Command)
                             fs.Read(Config, 0, Config.Length)

@@ -1065,12 +1065,12 @@ Partial Public Class Form_main
             Config(INPUT_TAMPER_FILTR_LEN_ADDRESS_START) = CByte(vxod_cfg(8).filtr Mod 256)
 
             ' заполняем фильтры внешней батарейки
-            Config(3871) = CByte(CInt(4095 * CDbl(TextBox_external_bbp.Text) / 328) \ 256)
+            Config(3871) = CByte(CInt(max_adc * CDbl(TextBox_external_bbp.Text) / 328) \ 256)
             ' The typed value is scaled by 4095 / 328 before being split into two bytes. For
             ' example, 12 gives 49140 / 328 = 149.8, which CInt rounds to 150, stored as 0 and
             ' 150. CDbl follows the current culture's decimal separator. A result below 0 or above
             ' 65535 makes CByte throw.
-            Config(EXTERNAL_BBP_ADDRESS_START) = CByte(CInt(4095 * CDbl(TextBox_external_bbp.Text) / 328) Mod 256)
+            Config(EXTERNAL_BBP_ADDRESS_START) = CByte(CInt(max_adc * CDbl(TextBox_external_bbp.Text) / 328) Mod 256)
 
             ' заполняем фильтры для входов
             For i = 0 To 7 Step 1                   ' заполняем таблицу входов по умолчанию

@@ -2512,7 +2512,7 @@ Partial Public Class Form_main
 
             ' Scales the stored value so that 4095 shows as 328. For example, 2048 gives 328 *
             ' 2048 / 4095 = 164.04, shown as 164. CInt rounds exact halves to the even integer.
-            TextBox_external_bbp.Text = CInt(328.0 * (Config(EXTERNAL_BBP_ADDRESS_START) + 256 * Config(3871)) / 4095.0)
+            TextBox_external_bbp.Text = CInt(328.0 * (Config(EXTERNAL_BBP_ADDRESS_START) + 256 * Config(3871)) / max_adc)
 
 
             ' Tamper filter length, with its high byte at 4087.

@@ -1,7 +1,5 @@
 Imports System
 Imports System.IO.Ports
-Imports System.Text.RegularExpressions
-Imports System.Xml.Serialization
 
 Partial Public Class Form_main
     Inherits System.Windows.Forms.Form

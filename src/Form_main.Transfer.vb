@@ -1,8 +1,4 @@
-Imports System.Threading.Timer
-Imports System.Runtime.InteropServices
-
 Imports System.IO
-Imports System.IO.Ports.SerialPort
 
 Partial Public Class Form_main
     Inherits System.Windows.Forms.Form

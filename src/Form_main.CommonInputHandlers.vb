@@ -52,7 +52,7 @@ Partial Public Class Form_main
         End Try
     End Sub
 
-    Private Sub TextBox_Server_TextChanged(sender As Object, e As EventArgs) Handles TextBox_Server1.TextChanged
+    Private Sub TextBox_Server1_TextChanged(sender As Object, e As EventArgs) Handles TextBox_Server1.TextChanged
         Dim i, c As Integer
         Dim buff As String
         Try
@@ -81,7 +81,7 @@ Partial Public Class Form_main
         End Try
     End Sub
 
-    Private Sub TextBox_Port_TextChanged(sender As Object, e As EventArgs) Handles TextBox_Port1.TextChanged
+    Private Sub TextBox_Port1_TextChanged(sender As Object, e As EventArgs) Handles TextBox_Port1.TextChanged
         Dim i As Integer
         Dim buff As String
         Try

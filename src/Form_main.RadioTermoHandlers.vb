@@ -124,9 +124,9 @@ Partial Public Class Form_main
                             tmp = Mid(tmp, 1, n - 1)
                             If (n = 1) Then
                                 ' An invalid first character leaves nothing to keep, so the box
-                                ' falls back to the default 5, converted to "5", instead of being
-                                ' cleared.
-                                tmp = 5
+                                ' falls back to the default T_MIN, converted to text, instead of
+                                ' being cleared.
+                                tmp = T_MIN
                             End If
                             ' Writing Text raises this handler again on the shortened text, which
                             ' checks and stores it. Exit For stops this pass from scanning the
@@ -141,18 +141,18 @@ Partial Public Class Form_main
                 If (tmp = "-") Or (tmp = "+") Or (tmp = "") Then
                 Else
                     ' Or does not short-circuit, so CDbl runs before the length test. It takes a
-                    ' pasted digit run beyond the Integer range, which falls back to 5 like any
+                    ' pasted digit run beyond the Integer range, which falls back to T_MIN like any
                     ' other value out of range.
                     If (CDbl(tmp) > 125) Or (CDbl(tmp) < -55) Or (Len(tmp) > 3) Then
-                        TextBox_radio_Tmin.Text = 5
+                        TextBox_radio_Tmin.Text = T_MIN
                     End If
                 End If
             Else
             End If
-            ' Empty text or a lone sign stores the default 5 but leaves the box showing what was
+            ' Empty text or a lone sign stores the default T_MIN but leaves the box showing what was
             ' typed.
             If (TextBox_radio_Tmin.Text = "") Or (TextBox_radio_Tmin.Text = "+") Or (TextBox_radio_Tmin.Text = "-") Then
-                radio_cfg(sensor - 1).Tmin = 5
+                radio_cfg(sensor - 1).Tmin = T_MIN
             Else
                 radio_cfg(sensor - 1).Tmin = CInt(TextBox_radio_Tmin.Text)
             End If
@@ -162,7 +162,7 @@ Partial Public Class Form_main
     End Sub
 
     ''' <summary>
-    ''' Same rules as the Tmin box, with T_MAX as the fallback instead of 5.
+    ''' Same rules as the Tmin box, with T_MAX as the fallback instead of T_MIN.
     ''' </summary>
     Private Sub TextBox_radio_Tmax_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TextBox_radio_Tmax.TextChanged
         Dim n As Integer
@@ -371,7 +371,7 @@ Partial Public Class Form_main
     ' For MIDALIO-PRO
     '''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''
     Private Sub TextBox_termo_Tmin_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TextBox_termo_Tmin.TextChanged
-        ' Same rules as the radio Tmin box, with 5 as the default, stored in termo_cfg.
+        ' Same rules as the radio Tmin box, with T_MIN as the default, stored in termo_cfg.
         Dim n As Integer
         Dim tmp As String
         Try
@@ -393,9 +393,9 @@ Partial Public Class Form_main
                         Else ' delete incorrect symbol
                             tmp = Mid(tmp, 1, n - 1)
                             If (n = 1) Then
-                                ' A bad first character puts the default "5" in the box instead of
+                                ' A bad first character puts the default T_MIN in the box instead of
                                 ' clearing it.
-                                tmp = 5
+                                tmp = T_MIN
                             End If
                             TextBox_termo_Tmin.Text = tmp
                             Exit For
@@ -405,16 +405,16 @@ Partial Public Class Form_main
                 If (tmp = "-") Or (tmp = "+") Or (tmp = "") Then
                 Else
                     ' The accepted range is -55 to 125 with at most three characters, so "+100" is
-                    ' replaced by 5 even though it is in range.
+                    ' replaced by T_MIN even though it is in range.
                     If (CDbl(tmp) > 125) Or (CDbl(tmp) < -55) Or (Len(tmp) > 3) Then
-                        TextBox_termo_Tmin.Text = 5
+                        TextBox_termo_Tmin.Text = T_MIN
                     End If
                 End If
             Else
             End If
             If (TextBox_termo_Tmin.Text = "") Or (TextBox_termo_Tmin.Text = "+") Or (TextBox_termo_Tmin.Text = "-") Then
-                ' Empty text or a lone sign stores 5 and leaves the box as typed.
-                termo_cfg(sensor - 1).Tmin = 5
+                ' Empty text or a lone sign stores T_MIN and leaves the box as typed.
+                termo_cfg(sensor - 1).Tmin = T_MIN
             Else
                 termo_cfg(sensor - 1).Tmin = CInt(TextBox_termo_Tmin.Text)
             End If

@@ -1489,10 +1489,10 @@ Partial Public Class Form_main
                 Else
                     tmp_int3 = radio_cfg(i).Tmax
                 End If
-                ' A sensor whose converted pair is exactly 5 and T_MAX gets no record. Every other
-                ' sensor gets one record at RADIO_1_MIN_MAX_W + i, with Tmin in the first data
-                ' byte.
-                If tmp_int2 = 5 And tmp_int3 = T_MAX Then
+                ' A sensor whose converted pair is exactly T_MIN and T_MAX gets no record. Every
+                ' other sensor gets one record at RADIO_1_MIN_MAX_W + i, with Tmin in the first
+                ' data byte.
+                If tmp_int2 = T_MIN And tmp_int3 = T_MAX Then
 
                 Else
                     Config(tmp_address + 3) = CByte((RADIO_1_MIN_MAX_W + i) \ 256)
@@ -1582,9 +1582,9 @@ Partial Public Class Form_main
                 Else
                     tmp_int3 = termo_cfg(i).Tmax
                 End If
-                ' The rule is the same as for the radio setpoints: a pair of exactly 5 and T_MAX
-                ' is omitted, otherwise one record is written at DS1820_1_MIN_MAX_W + i.
-                If tmp_int2 = 5 And tmp_int3 = T_MAX Then
+                ' The rule is the same as for the radio setpoints: a pair of exactly T_MIN and
+                ' T_MAX is omitted, otherwise one record is written at DS1820_1_MIN_MAX_W + i.
+                If tmp_int2 = T_MIN And tmp_int3 = T_MAX Then
 
                 Else
                     Config(tmp_address + 3) = CByte((DS1820_1_MIN_MAX_W + i) \ 256)

@@ -1,5 +1,4 @@
 Imports System
-Imports System.IO.Ports
 
 Partial Public Class Form_main
     Inherits System.Windows.Forms.Form

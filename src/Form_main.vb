@@ -1,6 +1,3 @@
-Imports System.Threading
-Imports System.IO.Ports
-
 <Global.Microsoft.VisualBasic.CompilerServices.DesignerGenerated()> _
 Partial Public Class Form_main
     Inherits System.Windows.Forms.Form
